@@ -1,8 +1,6 @@
 Option Strict On
 Option Explicit On 
 
-Imports System.IO
-
 Public NotInheritable Class SplashScreen
 
     Private Sub SplashScreen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
